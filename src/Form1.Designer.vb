@@ -32,7 +32,7 @@ Partial Class Form1
         '
         Me.Button1.Location = New System.Drawing.Point(72, 23)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(72, 20)
+        Me.Button1.Size = New System.Drawing.Size(72, 24)
         Me.Button1.TabIndex = 0
         Me.Button1.Text = "ini oku"
         '
@@ -54,7 +54,7 @@ Partial Class Form1
         '
         Me.Button2.Location = New System.Drawing.Point(72, 80)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(72, 20)
+        Me.Button2.Size = New System.Drawing.Size(72, 24)
         Me.Button2.TabIndex = 2
         Me.Button2.Text = "data oku"
         '

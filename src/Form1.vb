@@ -6,6 +6,7 @@ Public Class Form1
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        FenbedorWebService.Url = System.Configuration.ConfigurationManager.AppSettings("ServiceUrl")
 
     End Sub
 

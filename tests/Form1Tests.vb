@@ -1,0 +1,53 @@
+Public Class Form1Tests
+    ' Job 1: the built program, started as a user starts it, stays up showing its window.
+    <Fact>
+    Sub ProgramStartsAndStaysUp()
+        Dim program = Diagnostics.Process.Start("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceApplication1.exe") & """")
+        Try
+            Assert.False(program.WaitForExit(5000))
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub IniOkuButtonShowsFirstRecord()
+        Dim form As New Form1()
+        form.Show()
+        form.Button1.PerformClick()
+        Assert.Equal("1,Ali,Yilmaz", form.Label1.Text)
+    End Sub
+
+    <Fact>
+    Sub DataOkuButtonShowsJsonOfRecords()
+        Dim form As New Form1()
+        form.Show()
+        form.Button2.PerformClick()
+        Assert.Equal("[{""No"":""1"",""Ad"":""Ali"",""Soyad"":""Yilmaz""},{""No"":""2"",""Ad"":""Ayse"",""Soyad"":""Demir""}]", form.Label2.Text)
+    End Sub
+
+    <Fact>
+    Sub IniOkuReturnsIniText()
+        Assert.Equal("[Service]" & vbLf & "Sunucu=127.0.0.1" & vbLf & "Veritabani=Kayitlar.csv" & vbLf, New Form1().IniOku())
+    End Sub
+
+    <Fact>
+    Sub HelloWorldGreets()
+        Assert.Equal("Hello World", New Form1().FenbedorWebService.HelloWorld())
+    End Sub
+
+    <Fact>
+    Sub BeginEndGivesWhatTheCallGives()
+        Dim service = New Form1().FenbedorWebService
+        Assert.Equal(service.getjSon(), service.EndgetjSon(service.BegingetjSon(Nothing, Nothing)))
+    End Sub
+
+    ' The calls' error path: with nothing listening at the address, the exception escapes the click.
+    <Fact>
+    Sub CallThrowsWhenNothingListens()
+        Dim form As New Form1()
+        form.FenbedorWebService.Url = "http://127.0.0.1:9/WS_JSON/Service.asmx"
+        form.Show()
+        Assert.Throws(Of Net.WebException)(Sub() form.Button1.PerformClick())
+    End Sub
+End Class
