@@ -36,10 +36,12 @@ Public Class Form1Tests
         Assert.Equal("Hello World", New Form1().FenbedorWebService.HelloWorld())
     End Sub
 
+    ' Off the form's thread: there, Mono posts the call's completion to the form's message loop,
+    ' which a waiting EndgetjSon blocks.
     <Fact>
     Sub BeginEndGivesWhatTheCallGives()
         Dim service = New Form1().FenbedorWebService
-        Assert.Equal(service.getjSon(), service.EndgetjSon(service.BegingetjSon(Nothing, Nothing)))
+        Assert.Equal(service.getjSon(), Threading.Tasks.Task.Run(Function() service.EndgetjSon(service.BegingetjSon(Nothing, Nothing))).Result)
     End Sub
 
     ' The calls' error path: with nothing listening at the address, the exception escapes the click.
