@@ -6,11 +6,11 @@ Module Program
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:8080/WS_JSON/")
         listener.Start()
+        Dim tempuri As XNamespace = "http://tempuri.org/"
+        Dim soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
         Do
             Dim context = listener.GetContext()
             Dim operation = context.Request.Headers("SOAPAction").Trim(""""c).Replace("http://tempuri.org/", "")
-            Dim tempuri As XNamespace = "http://tempuri.org/"
-            Dim soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
             Dim response As New XElement(tempuri + (operation & "Response"))
             Dim result = Answer(operation)
             If result IsNot Nothing Then response.Add(New XElement(tempuri + (operation & "Result"), result))
