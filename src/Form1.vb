@@ -24,7 +24,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The SOAP call runs on the UI thread, so the form stays unresponsive until the call
         ' returns, and any exception it throws escapes this handler.
-        Label1.Text = KayitOku()
+        Label1.Text = IniOku()
 
     End Sub
 

@@ -11,11 +11,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub IniOkuButtonShowsFirstRecord()
+    Sub IniOkuButtonShowsIniText()
         Dim form As New Form1()
         form.Show()
         form.Button1.PerformClick()
-        Assert.Equal("1,Ali,Yilmaz", form.Label1.Text)
+        Assert.Equal("[Service]" & vbLf & "Sunucu=127.0.0.1" & vbLf & "Veritabani=Kayitlar.csv" & vbLf, form.Label1.Text)
     End Sub
 
     <Fact>
@@ -27,8 +27,8 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub IniOkuReturnsIniText()
-        Assert.Equal("[Service]" & vbLf & "Sunucu=127.0.0.1" & vbLf & "Veritabani=Kayitlar.csv" & vbLf, New Form1().IniOku())
+    Sub KayitOkuReturnsFirstRecord()
+        Assert.Equal("1,Ali,Yilmaz", New Form1().KayitOku())
     End Sub
 
     <Fact>
