@@ -37,11 +37,12 @@ Public Class Form1Tests
     End Sub
 
     ' Off the form's thread: there, Mono posts the call's completion to the form's message loop,
-    ' which a waiting EndgetjSon blocks.
+    ' which a waiting EndgetjSon blocks. A LongRunning task gets its own thread, and .Result never
+    ' runs it inline on this one, as it may a Task.Run task.
     <Fact>
     Sub BeginEndGivesWhatTheCallGives()
         Dim service = New Form1().FenbedorWebService
-        Assert.Equal(service.getjSon(), Threading.Tasks.Task.Run(Function() service.EndgetjSon(service.BegingetjSon(Nothing, Nothing))).Result)
+        Assert.Equal(service.getjSon(), Threading.Tasks.Task.Factory.StartNew(Function() service.EndgetjSon(service.BegingetjSon(Nothing, Nothing)), Threading.Tasks.TaskCreationOptions.LongRunning).Result)
     End Sub
 
     ' The calls' error path: with nothing listening at the address, the exception escapes the click.
