@@ -1,5 +1,5 @@
 Public Class Form1Tests
-    ' Job 1: the built program, started as a user starts it, stays up showing its window.
+    ' The built program, started as a user starts it, stays up showing its window.
     <Fact>
     Sub ProgramStartsAndStaysUp()
         Dim program = Diagnostics.Process.Start("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DeviceApplication1.exe") & """")
